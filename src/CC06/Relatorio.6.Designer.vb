@@ -1,0 +1,5 @@
+Namespace CC06
+Partial Public Class Relatorio
+    Inherits Telerik.Reporting.Report
+End Class
+End Namespace
