@@ -1,0 +1,117 @@
+Imports Telerik.Reporting
+
+''' <summary>One test a report job: built from filled data as the caller builds it, then bound.</summary>
+Public Class ReportTests
+    <Fact>
+    Sub CC01_minutes_take_number_and_text_from_the_construtor()
+        Dim d As New CC01.Construtor With {.NumActa = "7", .Texto = "Aprovada a conta.", .NomeEscola = "Escola A", .Telefone = "291000000"}
+        Dim r As New CC01.Relatorio(d)
+        Assert.Equal("ATA NÚMERO 7", Text(r, "txtTitulo"))
+        Assert.Equal("Aprovada a conta.", Text(r, "TextBox3"))
+        Assert.Equal("Escola A", Text(r, "txtNomeEscola"))
+        Assert.Equal("Telf.:291000000", Text(r, "txtTelfEscola"))
+        Assert.Equal("CC01", Text(r, "txtIDRelatorio"))
+        AssertFieldsBound(r, d)
+    End Sub
+
+    <Fact>
+    Sub CC03_certificate_states_the_period_and_binds_the_accounts()
+        Dim d As New CC03.Construtor With {.Concelho = "Funchal", .Ano = "2025", .PrimeiroDiaGerencia = "1", .PrimeiroMesGerencia = "janeiro",
+            .UltimoDiaGerencia = "31", .UltimoMesGerencia = "dezembro"}
+        Dim r As New CC03.Relatorio(d)
+        Dim contas As New List(Of CC03.Formula) From {New CC03.Formula With {.Banco = "CGD", .Conta = "123", .CertidaoEncer_Valor = 10.5}}
+        r.SetToReport(contas)
+        Assert.Equal("Certifica-se que a situação de saldo da conta relativa à gerência desde 1 de janeiro a 31 de dezembro de 2025, é a seguinte :", Text(r, "TextBox1"))
+        Assert.Equal("Funchal, 1 de janeiro de 2025", Text(r, "TextBox8"))
+        Assert.Same(contas, r.DataSource)
+        AssertFieldsBound(r, contas)
+    End Sub
+
+    <Fact>
+    Sub CC04_ledger_binds_its_entries_and_totals()
+        Dim f As New CC04.Formula With {.Ano = "2025"}
+        f.ListaDados.Add(New CC04.Formula.Dados With {.Descricao = "Cheque", .Debito = 5})
+        Dim r As New CC04.Relatorio()
+        r.SetToReport(f)
+        Assert.Same(f, r.DataSource)
+        Assert.Equal("=Fields.SumarioDebito", Text(r, "TextBox12"))
+        AssertFieldsBound(r, f)
+    End Sub
+
+    <Fact>
+    Sub CC05_binds_the_document_rows()
+        Dim f As New CC05.Formula With {.Titulo = "Relação de documentos", .Total = "15,00"}
+        f.ListaDados.Add(New CC05.Formula.Dados With {.Doc1 = "F1", .Valor1 = 15})
+        Dim r As New CC05.Relatorio()
+        r.SetToReport(f)
+        Assert.Same(f, r.DataSource)
+        Assert.Contains("ListaDados", FieldsRead(r))
+        AssertFieldsBound(r, f)
+    End Sub
+
+    <Fact>
+    Sub CC06_binds_the_account_map()
+        Dim f As New CC06.Formula With {.Ano = "2025"}
+        f.Data.TotalS = 3
+        Dim r As New CC06.Relatorio()
+        r.SetToReport(f)
+        Assert.Same(f, r.DataSource)
+        Assert.Contains("TotalS", FieldsRead(r))
+        AssertFieldsBound(r, f)
+    End Sub
+
+    <Fact>
+    Sub CC11_states_the_period_and_binds_the_people()
+        Dim d As New CC11.Construtor With {.Concelho = "Funchal", .Ano = "2025", .PrimeiroDiaGerencia = "1", .PrimeiroMesGerencia = "janeiro",
+            .UltimoDiaGerencia = "31", .UltimoMesGerencia = "dezembro", .NomeEscola = "Escola A"}
+        Dim r As New CC11.Relatorio(d)
+        Dim pessoas As New List(Of CC11.Formula) From {New CC11.Formula With {.Titulo = "Presidente", .Nome = "Ana", .Endereco = "Rua 1"}}
+        r.SetToReport(pessoas)
+        Assert.Equal("Gerência de 1 de janeiro a 31 de dezembro de 2025", Text(r, "txtTExto"))
+        Assert.Equal("Funchal, ______ de __________________ de ________", Text(r, "txtConcelho"))
+        Assert.Equal("Escola A", Text(r, "txtNomeEscola"))
+        Assert.Same(pessoas, r.DataSource)
+        AssertFieldsBound(r, pessoas)
+    End Sub
+
+    <Fact>
+    Sub CC12_reads_the_school_names_of_any_data()
+        Dim data = New With {.NomeEscola = "Escola A", .SubEscola = "Secretaria"}
+        Dim r As New CC12 With {.DataSource = data}
+        Assert.Equal({"NomeEscola", "SubEscola"}, FieldsRead(r))
+        AssertFieldsBound(r, data)
+    End Sub
+
+    <Fact>
+    Sub SAS15_form_takes_every_value_from_the_formula()
+        Dim f As New SAS15.Formula With {.NomeAluno = "Rui", .DataNasc = "01/02/2010", .CodPostalAluno = "9000-001", .Escalao = "A"}
+        Dim r As New SAS15.Relatorio(f)
+        Assert.Same(f, r.DataSource)
+        Assert.Equal("Rui", Text(r, "TxtNomeAluno"))
+        Assert.Equal("01/02/2010", Text(r, "TxtDataNasc"))
+        Assert.Equal("9000-001", Text(r, "TxtCodPostalAluno"))
+        Assert.Equal("SAS15", Text(r, "txtIDRelatorio"))
+        AssertFieldsBound(r, f)
+    End Sub
+
+    <Fact>
+    Sub SAS24_binds_the_requisitions()
+        Dim linhas As New List(Of SAS24.Formula) From {New SAS24.Formula With {.Aluno = "Rui", .IdAluno = "1", .Titulo = "Matemática 5"}}
+        Dim r As New SAS24.Relatorio()
+        r.SetToReport(linhas)
+        Assert.Same(linhas, r.DataSource)
+        Assert.Contains("IdAluno", FieldsRead(r))
+        AssertFieldsBound(r, linhas)
+    End Sub
+
+    <Fact>
+    Sub SAS25_binds_the_textbook_list()
+        Dim f As New SAS25.Formula With {.Aluno = "Rui"}
+        f.Lista.Add(New SAS25.Formula.Manuais With {.Titulo = "Matemática 5", .Disciplina = "Matemática"})
+        Dim r As New SAS25.Relatorio()
+        r.SetToReport(f)
+        Assert.Same(f, r.DataSource)
+        Assert.Contains("Lista", FieldsRead(r))
+        AssertFieldsBound(r, f)
+    End Sub
+End Class
