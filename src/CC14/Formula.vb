@@ -48,7 +48,7 @@ Public Class Formula
         Public Property Disciplinas As List(Of Disciplina) = New List(Of Disciplina)()
     End Class
     Public Class Disciplina
-        Public Property bd As String
+        Public Property Disciplina As String
     End Class
 End Class
 End Namespace
