@@ -114,4 +114,71 @@ Public Class ReportTests
         Assert.Contains("Lista", FieldsRead(r))
         AssertFieldsBound(r, f)
     End Sub
+
+    <Fact>
+    Sub CC02_certificate_reads_the_closing_balance_text()
+        Dim f As New CC02.Formula With {.Ano = "2025", .Cofre = "12,00", .Deposito = "830,15", .UltimoDiaGerenciaAnterior = "31", .UltimoMesGerenciaAnterior = "dezembro"}
+        Dim r As New CC02.Relatorio()
+        r.SetToReport(f)
+        Assert.Same(f, r.DataSource)
+        Assert.Contains("{Fields.Cofre}", Text(r, "TextBox8"))
+        AssertFieldsBound(r, f)
+    End Sub
+
+    <Fact>
+    Sub CC07_cover_sheet_reads_the_period_text()
+        Dim f As New CC07.Formula With {.Ano = "2025", .DREN = "Direção Regional de Educação", .TotalDocumentos = "3"}
+        Dim r As New CC07.Relatorio()
+        r.SetToReport(f)
+        Assert.Same(f, r.DataSource)
+        Assert.Contains("{Fields.DREN}", Text(r, "TextBox2"))
+        AssertFieldsBound(r, f)
+    End Sub
+
+    <Fact>
+    Sub CC08_note_reads_the_balance_difference_text()
+        Dim f As New CC08.Formula With {.Ano = "2025", .Juros = "1,20", .Deposito = "830,15", .Cheques = "40,00"}
+        Dim r As New CC08.Relatorio()
+        r.SetToReport(f)
+        Assert.Same(f, r.DataSource)
+        Assert.Contains("{Fields.Cheques}", Text(r, "TextBox1"))
+        AssertFieldsBound(r, f)
+    End Sub
+
+    <Fact>
+    Sub CC09_letter_reads_the_period_text()
+        Dim f As New CC09.Formula With {.Ano = "2025", .DRE = "Direção Regional de Educação", .Tesoureiro = "O Tesoureiro"}
+        Dim r As New CC09.Relatorio()
+        r.SetToReport(f)
+        Assert.Same(f, r.DataSource)
+        Assert.Contains("{Fields.PrimeiroDiaGerencia}", Text(r, "TextBox4"))
+        AssertFieldsBound(r, f)
+    End Sub
+
+    <Fact>
+    Sub CC10_revenues_read_the_total_in_words()
+        Dim f As New CC10.Formula With {.Ano = "2025", .Total = 100, .Extenso = "cem euros", .Transportes = 100}
+        Dim r As New CC10.Relatorio()
+        r.SetToReport(f)
+        Assert.Same(f, r.DataSource)
+        Assert.Contains("{Fields.Extenso}", Text(r, "TextBox2"))
+        AssertFieldsBound(r, f)
+    End Sub
+
+    <Fact>
+    Sub CC14_contract_shows_the_school_logo_and_binds_the_contract()
+        Dim logo As New IO.MemoryStream
+        Using bitmap As New System.Drawing.Bitmap(3, 2)
+            bitmap.Save(logo, System.Drawing.Imaging.ImageFormat.Png)
+        End Using
+        DadosComuns.Escola.LogotipoEsquerda = logo.ToArray()
+        Dim f As New CC14.Formula With {.DadosParaImpressao = New CC14.Formula.DadosDoContrato With {.AlunoNome = "Rui", .AnoLetivo = "2025/2026"}}
+        f.DadosParaImpressao.Disciplinas.Add(New CC14.Formula.Disciplina With {.Disciplina = "Matemática"})
+        Dim r As New CC14.CC14()
+        r.SetToReport(f)
+        Assert.Equal(New System.Drawing.Size(3, 2), DirectCast(Find(Of PictureBox)(r, "pbLogoEsquerda").Value, System.Drawing.Image).Size)
+        Assert.Same(f, r.DataSource)
+        Assert.Contains("{Fields.AlunoNome}", Text(r, "TextBox4"))
+        AssertFieldsBound(r, f)
+    End Sub
 End Class
