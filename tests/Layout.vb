@@ -75,8 +75,9 @@ Module Layout
         Return names
     End Function
 
-    ''' <summary>Fails with the names of the fields that the layout reads and the bound data lacks.</summary>
-    Sub AssertFieldsBound(report As Report, data As Object)
+    ''' <summary>Fails unless the data is bound, with the names of the fields that the layout reads and the data lacks.</summary>
+    Sub AssertBound(report As Report, data As Object)
+        Assert.Same(data, report.DataSource)
         Dim members = DataMembers(data)
         Assert.Empty(FieldsRead(report).Where(Function(f) Not members.Contains(f)))
     End Sub

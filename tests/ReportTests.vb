@@ -11,7 +11,7 @@ Public Class ReportTests
         Assert.Equal("Escola A", Text(r, "txtNomeEscola"))
         Assert.Equal("Telf.:291000000", Text(r, "txtTelfEscola"))
         Assert.Equal("CC01", Text(r, "txtIDRelatorio"))
-        AssertFieldsBound(r, d)
+        Assert.Empty(FieldsRead(r))
     End Sub
 
     <Fact>
@@ -23,8 +23,7 @@ Public Class ReportTests
         r.SetToReport(contas)
         Assert.Equal("Certifica-se que a situação de saldo da conta relativa à gerência desde 1 de janeiro a 31 de dezembro de 2025, é a seguinte :", Text(r, "TextBox1"))
         Assert.Equal("Funchal, 1 de janeiro de 2025", Text(r, "TextBox8"))
-        Assert.Same(contas, r.DataSource)
-        AssertFieldsBound(r, contas)
+        AssertBound(r, contas)
     End Sub
 
     <Fact>
@@ -33,9 +32,8 @@ Public Class ReportTests
         f.ListaDados.Add(New CC04.Formula.Dados With {.Descricao = "Cheque", .Debito = 5})
         Dim r As New CC04.Relatorio()
         r.SetToReport(f)
-        Assert.Same(f, r.DataSource)
         Assert.Equal("=Fields.SumarioDebito", Text(r, "TextBox12"))
-        AssertFieldsBound(r, f)
+        AssertBound(r, f)
     End Sub
 
     <Fact>
@@ -44,9 +42,8 @@ Public Class ReportTests
         f.ListaDados.Add(New CC05.Formula.Dados With {.Doc1 = "F1", .Valor1 = 15})
         Dim r As New CC05.Relatorio()
         r.SetToReport(f)
-        Assert.Same(f, r.DataSource)
         Assert.Contains("ListaDados", FieldsRead(r))
-        AssertFieldsBound(r, f)
+        AssertBound(r, f)
     End Sub
 
     <Fact>
@@ -55,9 +52,8 @@ Public Class ReportTests
         f.Data.TotalS = 3
         Dim r As New CC06.Relatorio()
         r.SetToReport(f)
-        Assert.Same(f, r.DataSource)
         Assert.Contains("TotalS", FieldsRead(r))
-        AssertFieldsBound(r, f)
+        AssertBound(r, f)
     End Sub
 
     <Fact>
@@ -70,8 +66,7 @@ Public Class ReportTests
         Assert.Equal("Gerência de 1 de janeiro a 31 de dezembro de 2025", Text(r, "txtTExto"))
         Assert.Equal("Funchal, ______ de __________________ de ________", Text(r, "txtConcelho"))
         Assert.Equal("Escola A", Text(r, "txtNomeEscola"))
-        Assert.Same(pessoas, r.DataSource)
-        AssertFieldsBound(r, pessoas)
+        AssertBound(r, pessoas)
     End Sub
 
     <Fact>
@@ -79,19 +74,18 @@ Public Class ReportTests
         Dim data = New With {.NomeEscola = "Escola A", .SubEscola = "Secretaria"}
         Dim r As New CC12 With {.DataSource = data}
         Assert.Equal({"NomeEscola", "SubEscola"}, FieldsRead(r))
-        AssertFieldsBound(r, data)
+        AssertBound(r, data)
     End Sub
 
     <Fact>
     Sub SAS15_form_takes_every_value_from_the_formula()
         Dim f As New SAS15.Formula With {.NomeAluno = "Rui", .DataNasc = "01/02/2010", .CodPostalAluno = "9000-001", .Escalao = "A"}
         Dim r As New SAS15.Relatorio(f)
-        Assert.Same(f, r.DataSource)
         Assert.Equal("Rui", Text(r, "TxtNomeAluno"))
         Assert.Equal("01/02/2010", Text(r, "TxtDataNasc"))
         Assert.Equal("9000-001", Text(r, "TxtCodPostalAluno"))
         Assert.Equal("SAS15", Text(r, "txtIDRelatorio"))
-        AssertFieldsBound(r, f)
+        AssertBound(r, f)
     End Sub
 
     <Fact>
@@ -99,9 +93,8 @@ Public Class ReportTests
         Dim linhas As New List(Of SAS24.Formula) From {New SAS24.Formula With {.Aluno = "Rui", .IdAluno = "1", .Titulo = "Matemática 5"}}
         Dim r As New SAS24.Relatorio()
         r.SetToReport(linhas)
-        Assert.Same(linhas, r.DataSource)
         Assert.Contains("IdAluno", FieldsRead(r))
-        AssertFieldsBound(r, linhas)
+        AssertBound(r, linhas)
     End Sub
 
     <Fact>
@@ -110,9 +103,8 @@ Public Class ReportTests
         f.Lista.Add(New SAS25.Formula.Manuais With {.Titulo = "Matemática 5", .Disciplina = "Matemática"})
         Dim r As New SAS25.Relatorio()
         r.SetToReport(f)
-        Assert.Same(f, r.DataSource)
         Assert.Contains("Lista", FieldsRead(r))
-        AssertFieldsBound(r, f)
+        AssertBound(r, f)
     End Sub
 
     <Fact>
@@ -120,9 +112,8 @@ Public Class ReportTests
         Dim f As New CC02.Formula With {.Ano = "2025", .Cofre = "12,00", .Deposito = "830,15", .UltimoDiaGerenciaAnterior = "31", .UltimoMesGerenciaAnterior = "dezembro"}
         Dim r As New CC02.Relatorio()
         r.SetToReport(f)
-        Assert.Same(f, r.DataSource)
         Assert.Contains("{Fields.Cofre}", Text(r, "TextBox8"))
-        AssertFieldsBound(r, f)
+        AssertBound(r, f)
     End Sub
 
     <Fact>
@@ -130,9 +121,8 @@ Public Class ReportTests
         Dim f As New CC07.Formula With {.Ano = "2025", .DREN = "Direção Regional de Educação", .TotalDocumentos = "3"}
         Dim r As New CC07.Relatorio()
         r.SetToReport(f)
-        Assert.Same(f, r.DataSource)
         Assert.Contains("{Fields.DREN}", Text(r, "TextBox2"))
-        AssertFieldsBound(r, f)
+        AssertBound(r, f)
     End Sub
 
     <Fact>
@@ -140,9 +130,8 @@ Public Class ReportTests
         Dim f As New CC08.Formula With {.Ano = "2025", .Juros = "1,20", .Deposito = "830,15", .Cheques = "40,00"}
         Dim r As New CC08.Relatorio()
         r.SetToReport(f)
-        Assert.Same(f, r.DataSource)
         Assert.Contains("{Fields.Cheques}", Text(r, "TextBox1"))
-        AssertFieldsBound(r, f)
+        AssertBound(r, f)
     End Sub
 
     <Fact>
@@ -150,9 +139,8 @@ Public Class ReportTests
         Dim f As New CC09.Formula With {.Ano = "2025", .DRE = "Direção Regional de Educação", .Tesoureiro = "O Tesoureiro"}
         Dim r As New CC09.Relatorio()
         r.SetToReport(f)
-        Assert.Same(f, r.DataSource)
         Assert.Contains("{Fields.PrimeiroDiaGerencia}", Text(r, "TextBox4"))
-        AssertFieldsBound(r, f)
+        AssertBound(r, f)
     End Sub
 
     <Fact>
@@ -160,9 +148,8 @@ Public Class ReportTests
         Dim f As New CC10.Formula With {.Ano = "2025", .Total = 100, .Extenso = "cem euros", .Transportes = 100}
         Dim r As New CC10.Relatorio()
         r.SetToReport(f)
-        Assert.Same(f, r.DataSource)
         Assert.Contains("{Fields.Extenso}", Text(r, "TextBox2"))
-        AssertFieldsBound(r, f)
+        AssertBound(r, f)
     End Sub
 
     <Fact>
@@ -177,8 +164,7 @@ Public Class ReportTests
         Dim r As New CC14.CC14()
         r.SetToReport(f)
         Assert.Equal(New System.Drawing.Size(3, 2), DirectCast(Find(Of PictureBox)(r, "pbLogoEsquerda").Value, System.Drawing.Image).Size)
-        Assert.Same(f, r.DataSource)
         Assert.Contains("{Fields.AlunoNome}", Text(r, "TextBox4"))
-        AssertFieldsBound(r, f)
+        AssertBound(r, f)
     End Sub
 End Class
