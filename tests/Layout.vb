@@ -52,8 +52,9 @@ Module Layout
         Next
     End Function
 
-    ''' <summary>Names of the properties of the data's type and of every non-System type reachable from it, in any case,
-    ''' as the report's field names are matched (the data classes say EMail where footers read Fields.Email).</summary>
+    ''' <summary>Names of the properties of the data's type and of every non-System type reachable from it. They
+    ''' are compared without regard to case, as Visual Basic names are: several data classes say EMail where the
+    ''' shared footer reads Fields.Email.</summary>
     Function DataMembers(data As Object) As HashSet(Of String)
         Dim names As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
         Dim seen As New HashSet(Of Type)

@@ -60,10 +60,6 @@ Namespace Telerik.Reporting.Drawing
         Public Shared Operator -(a As Unit, b As Unit) As Unit
             Return New Unit(a.Value - b.ToUnit(a.Type).Value, a.Type)
         End Operator
-
-        Public Overrides Function ToString() As String
-            Return Value.ToString(Globalization.CultureInfo.InvariantCulture) & Type.ToString().ToLowerInvariant()
-        End Function
     End Structure
 
     Public Structure PointU
