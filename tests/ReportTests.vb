@@ -85,6 +85,7 @@ Public Class ReportTests
         Assert.Equal("01/02/2010", Text(r, "TxtDataNasc"))
         Assert.Equal("9000-001", Text(r, "TxtCodPostalAluno"))
         Assert.Equal("SAS15", Text(r, "txtIDRelatorio"))
+        Assert.Equal("=Fields.Escola_Morada", Text(r, "txtMoradaEScola"))
         AssertBound(r, f)
     End Sub
 

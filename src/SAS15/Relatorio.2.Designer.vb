@@ -1449,7 +1449,7 @@ Partial Class Relatorio
         Me.txtMoradaEScola.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.txtMoradaEScola.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.txtMoradaEScola.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.txtMoradaEScola.Value = "=Fields.Escola_Mail"
+        Me.txtMoradaEScola.Value = "=Fields.Escola_Morada"
         '
         'TextBox15
         '
