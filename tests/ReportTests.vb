@@ -22,7 +22,7 @@ Public Class ReportTests
         Dim contas As New List(Of CC03.Formula) From {New CC03.Formula With {.Banco = "CGD", .Conta = "123", .CertidaoEncer_Valor = 10.5}}
         r.SetToReport(contas)
         Assert.Equal("Certifica-se que a situação de saldo da conta relativa à gerência desde 1 de janeiro a 31 de dezembro de 2025, é a seguinte :", Text(r, "TextBox1"))
-        Assert.Equal("Funchal, 1 de janeiro de 2025", Text(r, "TextBox8"))
+        Assert.Equal("Funchal, 31 de dezembro de 2025", Text(r, "TextBox8"))
         AssertBound(r, contas)
     End Sub
 

@@ -22,8 +22,8 @@ Partial Public Class Relatorio
             TextBox1.Value = "Certifica-se que a situação de saldo da conta relativa à gerência desde " & _
                 .PrimeiroDiaGerencia & " de " & .PrimeiroMesGerencia & " a " & .UltimoDiaGerencia & " de " & .UltimoMesGerencia & " de " & .Ano & ", é a seguinte :"
 
-            ' Dated with the first day and month of the management period.
-            TextBox8.Value = .Concelho & ", " & .PrimeiroDiaGerencia & " de " & .PrimeiroMesGerencia & " de " & .Ano
+            ' Dated with the last day and month of the management period.
+            TextBox8.Value = .Concelho & ", " & .UltimoDiaGerencia & " de " & .UltimoMesGerencia & " de " & .Ano
             txtAno.Value = .Ano
             txtConcelho.Value = .Concelho
         End With
