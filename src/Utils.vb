@@ -38,7 +38,9 @@ Friend Class Utils
                     End If
                 End If
 
-                prop.Value.SetValue(item, v, Nothing)
+                Dim target = DirectCast(item, Object).GetType().GetProperty(prop.Key)
+                If Not target.CanWrite Then Continue For
+                target.SetValue(item, v, Nothing)
             Next
         Next
     End Sub
