@@ -146,7 +146,7 @@ Partial Class Relatorio
         Me.TextBox25.Name = "TextBox25"
         Me.TextBox25.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.4999996423721313R), Telerik.Reporting.Drawing.Unit.Cm(0.10000000149011612R))
         Me.TextBox25.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.TextBox25.Style.BorderStyle.Bottom = CType(2, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox25.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.TextBox25.StyleName = ""
         '
         'TextBox7
@@ -155,7 +155,7 @@ Partial Class Relatorio
         Me.TextBox7.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.4999995231628418R), Telerik.Reporting.Drawing.Unit.Cm(0.6653645634651184R))
         Me.TextBox7.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.TextBox7.Style.BorderColor.Default = System.Drawing.Color.White
-        Me.TextBox7.Style.BorderStyle.Right = CType(2, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox7.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.TextBox7.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox7.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox7.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
@@ -166,7 +166,7 @@ Partial Class Relatorio
         Me.TextBox28.Name = "TextBox28"
         Me.TextBox28.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.3000006675720215R), Telerik.Reporting.Drawing.Unit.Cm(0.10000000149011612R))
         Me.TextBox28.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.TextBox28.Style.BorderStyle.Bottom = CType(2, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox28.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.TextBox28.StyleName = ""
         '
         'TextBox9
@@ -176,8 +176,8 @@ Partial Class Relatorio
         Me.TextBox9.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.TextBox9.Style.BorderColor.Default = System.Drawing.Color.White
         Me.TextBox9.Style.BorderColor.Left = System.Drawing.Color.White
-        Me.TextBox9.Style.BorderStyle.Left = CType(2, Telerik.Reporting.Drawing.BorderType)
-        Me.TextBox9.Style.BorderStyle.Right = CType(2, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox9.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Dashed
+        Me.TextBox9.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.TextBox9.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox9.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox9.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
@@ -188,7 +188,7 @@ Partial Class Relatorio
         Me.TextBox29.Name = "TextBox29"
         Me.TextBox29.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.4999996423721313R), Telerik.Reporting.Drawing.Unit.Cm(0.10000000149011612R))
         Me.TextBox29.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.TextBox29.Style.BorderStyle.Bottom = CType(2, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox29.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.TextBox29.StyleName = ""
         '
         'TextBox11
@@ -198,8 +198,8 @@ Partial Class Relatorio
         Me.TextBox11.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.TextBox11.Style.BorderColor.Default = System.Drawing.Color.White
         Me.TextBox11.Style.BorderColor.Left = System.Drawing.Color.White
-        Me.TextBox11.Style.BorderStyle.Left = CType(2, Telerik.Reporting.Drawing.BorderType)
-        Me.TextBox11.Style.BorderStyle.Right = CType(2, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox11.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Dashed
+        Me.TextBox11.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.TextBox11.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox11.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox11.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
@@ -210,7 +210,7 @@ Partial Class Relatorio
         Me.TextBox30.Name = "TextBox30"
         Me.TextBox30.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.3000006675720215R), Telerik.Reporting.Drawing.Unit.Cm(0.10000000149011612R))
         Me.TextBox30.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.TextBox30.Style.BorderStyle.Bottom = CType(2, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox30.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.TextBox30.StyleName = ""
         '
         'TextBox13
@@ -220,8 +220,8 @@ Partial Class Relatorio
         Me.TextBox13.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.TextBox13.Style.BorderColor.Default = System.Drawing.Color.White
         Me.TextBox13.Style.BorderColor.Left = System.Drawing.Color.White
-        Me.TextBox13.Style.BorderStyle.Left = CType(2, Telerik.Reporting.Drawing.BorderType)
-        Me.TextBox13.Style.BorderStyle.Right = CType(2, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox13.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Dashed
+        Me.TextBox13.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.TextBox13.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox13.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox13.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
@@ -233,7 +233,7 @@ Partial Class Relatorio
         Me.TextBox31.Name = "TextBox31"
         Me.TextBox31.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.4999996423721313R), Telerik.Reporting.Drawing.Unit.Cm(0.10000000149011612R))
         Me.TextBox31.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.TextBox31.Style.BorderStyle.Bottom = CType(2, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox31.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.TextBox31.StyleName = ""
         '
         'TextBox15
@@ -243,8 +243,8 @@ Partial Class Relatorio
         Me.TextBox15.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.TextBox15.Style.BorderColor.Default = System.Drawing.Color.White
         Me.TextBox15.Style.BorderColor.Left = System.Drawing.Color.White
-        Me.TextBox15.Style.BorderStyle.Left = CType(2, Telerik.Reporting.Drawing.BorderType)
-        Me.TextBox15.Style.BorderStyle.Right = CType(2, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox15.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Dashed
+        Me.TextBox15.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.TextBox15.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox15.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox15.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
@@ -256,7 +256,7 @@ Partial Class Relatorio
         Me.TextBox32.Name = "TextBox32"
         Me.TextBox32.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.3000006675720215R), Telerik.Reporting.Drawing.Unit.Cm(0.10000000149011612R))
         Me.TextBox32.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.TextBox32.Style.BorderStyle.Bottom = CType(2, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox32.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.TextBox32.StyleName = ""
         '
         'TextBox17
@@ -266,8 +266,8 @@ Partial Class Relatorio
         Me.TextBox17.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.TextBox17.Style.BorderColor.Default = System.Drawing.Color.White
         Me.TextBox17.Style.BorderColor.Left = System.Drawing.Color.White
-        Me.TextBox17.Style.BorderStyle.Left = CType(2, Telerik.Reporting.Drawing.BorderType)
-        Me.TextBox17.Style.BorderStyle.Right = CType(2, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox17.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Dashed
+        Me.TextBox17.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.TextBox17.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox17.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox17.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
@@ -279,7 +279,7 @@ Partial Class Relatorio
         Me.TextBox33.Name = "TextBox33"
         Me.TextBox33.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.4999996423721313R), Telerik.Reporting.Drawing.Unit.Cm(0.10000000149011612R))
         Me.TextBox33.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.TextBox33.Style.BorderStyle.Bottom = CType(2, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox33.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.TextBox33.StyleName = ""
         '
         'TextBox19
@@ -289,8 +289,8 @@ Partial Class Relatorio
         Me.TextBox19.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.TextBox19.Style.BorderColor.Default = System.Drawing.Color.White
         Me.TextBox19.Style.BorderColor.Left = System.Drawing.Color.White
-        Me.TextBox19.Style.BorderStyle.Left = CType(2, Telerik.Reporting.Drawing.BorderType)
-        Me.TextBox19.Style.BorderStyle.Right = CType(2, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox19.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Dashed
+        Me.TextBox19.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.TextBox19.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox19.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox19.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
@@ -302,7 +302,7 @@ Partial Class Relatorio
         Me.TextBox34.Name = "TextBox34"
         Me.TextBox34.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.3000006675720215R), Telerik.Reporting.Drawing.Unit.Cm(0.10000000149011612R))
         Me.TextBox34.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.TextBox34.Style.BorderStyle.Bottom = CType(2, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox34.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.TextBox34.StyleName = ""
         '
         'TextBox27
@@ -312,8 +312,8 @@ Partial Class Relatorio
         Me.TextBox27.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.TextBox27.Style.BorderColor.Default = System.Drawing.Color.White
         Me.TextBox27.Style.BorderColor.Left = System.Drawing.Color.White
-        Me.TextBox27.Style.BorderStyle.Left = CType(2, Telerik.Reporting.Drawing.BorderType)
-        Me.TextBox27.Style.BorderStyle.Right = CType(2, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox27.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Dashed
+        Me.TextBox27.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.TextBox27.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox27.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox27.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
@@ -325,7 +325,7 @@ Partial Class Relatorio
         Me.TextBox35.Name = "TextBox35"
         Me.TextBox35.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.4999996423721313R), Telerik.Reporting.Drawing.Unit.Cm(0.10000000149011612R))
         Me.TextBox35.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.TextBox35.Style.BorderStyle.Bottom = CType(2, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox35.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.TextBox35.StyleName = ""
         '
         'TextBox21
@@ -335,8 +335,8 @@ Partial Class Relatorio
         Me.TextBox21.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.TextBox21.Style.BorderColor.Default = System.Drawing.Color.White
         Me.TextBox21.Style.BorderColor.Left = System.Drawing.Color.White
-        Me.TextBox21.Style.BorderStyle.Left = CType(2, Telerik.Reporting.Drawing.BorderType)
-        Me.TextBox21.Style.BorderStyle.Right = CType(2, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox21.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Dashed
+        Me.TextBox21.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.TextBox21.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox21.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox21.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
@@ -348,7 +348,7 @@ Partial Class Relatorio
         Me.TextBox36.Name = "TextBox36"
         Me.TextBox36.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.3000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.10000000149011612R))
         Me.TextBox36.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.TextBox36.Style.BorderStyle.Bottom = CType(2, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox36.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.TextBox36.StyleName = ""
         '
         'TextBox23
@@ -357,7 +357,7 @@ Partial Class Relatorio
         Me.TextBox23.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.299999952316284R), Telerik.Reporting.Drawing.Unit.Cm(0.6653645634651184R))
         Me.TextBox23.Style.BackgroundColor = System.Drawing.Color.Silver
         Me.TextBox23.Style.BorderColor.Left = System.Drawing.Color.White
-        Me.TextBox23.Style.BorderStyle.Left = CType(2, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox23.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.TextBox23.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox23.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox23.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
@@ -465,15 +465,15 @@ Partial Class Relatorio
         Me.Table1.RowGroups.Add(TableGroup21)
         Me.Table1.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(19.0R), Telerik.Reporting.Drawing.Unit.Cm(1.1886976957321167R))
         Me.Table1.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.Table1.Style.BorderStyle.Bottom = CType(2, Telerik.Reporting.Drawing.BorderType)
+        Me.Table1.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dashed
         '
         'TextBox8
         '
         Me.TextBox8.Name = "TextBox8"
         Me.TextBox8.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.5R), Telerik.Reporting.Drawing.Unit.Cm(0.4233333170413971R))
         Me.TextBox8.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.TextBox8.Style.BorderStyle.Left = CType(2, Telerik.Reporting.Drawing.BorderType)
-        Me.TextBox8.Style.BorderStyle.Right = CType(2, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox8.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Dashed
+        Me.TextBox8.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.TextBox8.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox8.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.TextBox8.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
@@ -484,7 +484,7 @@ Partial Class Relatorio
         Me.TextBox10.Name = "TextBox10"
         Me.TextBox10.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.3000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.4233333170413971R))
         Me.TextBox10.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.TextBox10.Style.BorderStyle.Right = CType(2, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox10.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.TextBox10.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox10.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.TextBox10.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
@@ -495,8 +495,8 @@ Partial Class Relatorio
         Me.TextBox37.Name = "TextBox37"
         Me.TextBox37.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.5R), Telerik.Reporting.Drawing.Unit.Cm(0.4233333170413971R))
         Me.TextBox37.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.TextBox37.Style.BorderStyle.Left = CType(2, Telerik.Reporting.Drawing.BorderType)
-        Me.TextBox37.Style.BorderStyle.Right = CType(2, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox37.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Dashed
+        Me.TextBox37.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.TextBox37.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox37.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.TextBox37.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
@@ -507,8 +507,8 @@ Partial Class Relatorio
         Me.TextBox12.Name = "TextBox12"
         Me.TextBox12.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.5R), Telerik.Reporting.Drawing.Unit.Cm(0.4233333170413971R))
         Me.TextBox12.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.TextBox12.Style.BorderStyle.Left = CType(2, Telerik.Reporting.Drawing.BorderType)
-        Me.TextBox12.Style.BorderStyle.Right = CType(2, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox12.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Dashed
+        Me.TextBox12.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.TextBox12.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox12.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.TextBox12.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
@@ -519,8 +519,8 @@ Partial Class Relatorio
         Me.TextBox16.Name = "TextBox16"
         Me.TextBox16.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.5R), Telerik.Reporting.Drawing.Unit.Cm(0.4233333170413971R))
         Me.TextBox16.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.TextBox16.Style.BorderStyle.Left = CType(2, Telerik.Reporting.Drawing.BorderType)
-        Me.TextBox16.Style.BorderStyle.Right = CType(2, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox16.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Dashed
+        Me.TextBox16.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.TextBox16.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox16.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.TextBox16.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
@@ -531,8 +531,8 @@ Partial Class Relatorio
         Me.TextBox20.Name = "TextBox20"
         Me.TextBox20.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.5R), Telerik.Reporting.Drawing.Unit.Cm(0.4233333170413971R))
         Me.TextBox20.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.TextBox20.Style.BorderStyle.Left = CType(2, Telerik.Reporting.Drawing.BorderType)
-        Me.TextBox20.Style.BorderStyle.Right = CType(2, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox20.Style.BorderStyle.Left = Telerik.Reporting.Drawing.BorderType.Dashed
+        Me.TextBox20.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.TextBox20.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox20.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.TextBox20.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
@@ -543,7 +543,7 @@ Partial Class Relatorio
         Me.TextBox24.Name = "TextBox24"
         Me.TextBox24.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.3000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.4233333170413971R))
         Me.TextBox24.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.TextBox24.Style.BorderStyle.Right = CType(2, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox24.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.TextBox24.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox24.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.TextBox24.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
@@ -554,7 +554,7 @@ Partial Class Relatorio
         Me.TextBox14.Name = "TextBox14"
         Me.TextBox14.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.3000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.4233333170413971R))
         Me.TextBox14.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.TextBox14.Style.BorderStyle.Right = CType(2, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox14.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.TextBox14.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox14.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.TextBox14.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
@@ -565,7 +565,7 @@ Partial Class Relatorio
         Me.TextBox18.Name = "TextBox18"
         Me.TextBox18.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.3000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.4233333170413971R))
         Me.TextBox18.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.TextBox18.Style.BorderStyle.Right = CType(2, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox18.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.TextBox18.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox18.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.TextBox18.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
@@ -576,7 +576,7 @@ Partial Class Relatorio
         Me.TextBox22.Name = "TextBox22"
         Me.TextBox22.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.3000001907348633R), Telerik.Reporting.Drawing.Unit.Cm(0.4233333170413971R))
         Me.TextBox22.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.TextBox22.Style.BorderStyle.Right = CType(2, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox22.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.TextBox22.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox22.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.TextBox22.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
@@ -587,7 +587,7 @@ Partial Class Relatorio
         Me.pageFooterSection1.Height = Telerik.Reporting.Drawing.Unit.Cm(2.0R)
         Me.pageFooterSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtTelfEscola, Me.txt_Impressao, Me.TextBox111, Me.txtIDRelatorio, Me.txtFaxEscola, Me.txtEmailEscola, Me.txtMoradaEScola})
         Me.pageFooterSection1.Name = "pageFooterSection1"
-        Me.pageFooterSection1.Style.BorderStyle.Top = CType(2, Telerik.Reporting.Drawing.BorderType)
+        Me.pageFooterSection1.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Dashed
         '
         'txtTelfEscola
         '
@@ -676,7 +676,7 @@ Partial Class Relatorio
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(18.99989891052246R), Telerik.Reporting.Drawing.Unit.Cm(2.999999761581421R))
         Me.Panel1.Style.BorderColor.Default = System.Drawing.Color.Silver
-        Me.Panel1.Style.BorderStyle.Default = CType(2, Telerik.Reporting.Drawing.BorderType)
+        Me.Panel1.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.Panel1.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
         '
         'pbLogoDireita
@@ -686,7 +686,7 @@ Partial Class Relatorio
         Me.pbLogoDireita.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(14.740416526794434R), Telerik.Reporting.Drawing.Unit.Cm(0.21166665852069855R))
         Me.pbLogoDireita.Name = "pbLogoDireita"
         Me.pbLogoDireita.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.809999942779541R), Telerik.Reporting.Drawing.Unit.Cm(1.4600000381469727R))
-        Me.pbLogoDireita.Sizing = CType(4, Telerik.Reporting.Drawing.ImageSizeMode)
+        Me.pbLogoDireita.Sizing = Telerik.Reporting.Drawing.ImageSizeMode.ScaleProportional
         '
         'txtSubEscola
         '
@@ -716,7 +716,7 @@ Partial Class Relatorio
         Me.pbLogoEsquerda.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.40000003576278687R), Telerik.Reporting.Drawing.Unit.Cm(0.21166665852069855R))
         Me.pbLogoEsquerda.Name = "pbLogoEsquerda"
         Me.pbLogoEsquerda.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(3.809999942779541R), Telerik.Reporting.Drawing.Unit.Cm(1.4600000381469727R))
-        Me.pbLogoEsquerda.Sizing = CType(4, Telerik.Reporting.Drawing.ImageSizeMode)
+        Me.pbLogoEsquerda.Sizing = Telerik.Reporting.Drawing.ImageSizeMode.ScaleProportional
         '
         'Panel2
         '
@@ -746,8 +746,8 @@ Partial Class Relatorio
         Me.TextBox4.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.7999999523162842R), Telerik.Reporting.Drawing.Unit.Cm(0.49999934434890747R))
         Me.TextBox4.Style.BackgroundColor = System.Drawing.Color.Gray
         Me.TextBox4.Style.BorderColor.Default = System.Drawing.Color.Gray
-        Me.TextBox4.Style.BorderStyle.Bottom = CType(2, Telerik.Reporting.Drawing.BorderType)
-        Me.TextBox4.Style.BorderStyle.Top = CType(2, Telerik.Reporting.Drawing.BorderType)
+        Me.TextBox4.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dashed
+        Me.TextBox4.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.TextBox4.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
         Me.TextBox4.Style.Color = System.Drawing.Color.White
         Me.TextBox4.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
@@ -760,9 +760,9 @@ Partial Class Relatorio
         Me.txtAno.Name = "txtAno"
         Me.txtAno.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.8996999263763428R), Telerik.Reporting.Drawing.Unit.Cm(0.4999997615814209R))
         Me.txtAno.Style.BorderColor.Default = System.Drawing.Color.Gray
-        Me.txtAno.Style.BorderStyle.Bottom = CType(2, Telerik.Reporting.Drawing.BorderType)
-        Me.txtAno.Style.BorderStyle.Right = CType(2, Telerik.Reporting.Drawing.BorderType)
-        Me.txtAno.Style.BorderStyle.Top = CType(2, Telerik.Reporting.Drawing.BorderType)
+        Me.txtAno.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Dashed
+        Me.txtAno.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Dashed
+        Me.txtAno.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.txtAno.Style.BorderWidth.Default = Telerik.Reporting.Drawing.Unit.Point(0.5R)
         Me.txtAno.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.txtAno.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
