@@ -14,7 +14,7 @@ Friend Class Utils
         Dim propertiesTo = (From x In para.First().GetType().GetProperties Select x.Name)
 
         ' Two public properties with the same name, as with Shadows, make ToDictionary throw.
-        Dim propertiesFrom = (From k In DirectCast(de, Object).GetType().GetProperties() Select k.Name, k) _
+        Dim propertiesFrom = (From k In de.GetType().GetProperties() Select k.Name, k) _
                 .ToDictionary(Function(k) k.Name, Function(v) v.k)
 
         For Each item In para
@@ -38,7 +38,7 @@ Friend Class Utils
                     End If
                 End If
 
-                Dim target = DirectCast(item, Object).GetType().GetProperty(prop.Key)
+                Dim target = item.GetType().GetProperty(prop.Key)
                 If Not target.CanWrite Then Continue For
                 target.SetValue(item, v, Nothing)
             Next
@@ -49,11 +49,11 @@ Friend Class Utils
     ''' Copy values
     ''' </summary>
     Public Shared Sub CopyValues(Of T, TT)(de As T, para As TT)
-        Dim propertiesFrom As Dictionary(Of String, PropertyInfo) = (From k In DirectCast(de, Object) _
+        Dim propertiesFrom As Dictionary(Of String, PropertyInfo) = (From k In de _
             .GetType().GetProperties() Select k.Name, k) _
             .ToDictionary(Function(k) k.Name, Function(v) v.k)
 
-        Dim propertiesTo As Dictionary(Of String, PropertyInfo) = (From k In DirectCast(para, Object) _
+        Dim propertiesTo As Dictionary(Of String, PropertyInfo) = (From k In para _
             .GetType().GetProperties() Select k.Name, k) _
             .ToDictionary(Function(k) k.Name, Function(v) v.k)
 
@@ -90,7 +90,7 @@ Friend Class Utils
     End Function
 
     Public Shared Function ExtractProps(Of T)(obj As T) As Dictionary(Of String, PropertyInfo)
-        Return (From k In DirectCast(obj, Object).GetType().GetProperties() Select k.Name, k) _
+        Return (From k In obj.GetType().GetProperties() Select k.Name, k) _
                .ToDictionary(Function(k) k.Name, Function(v) v.k)
     End Function
 
